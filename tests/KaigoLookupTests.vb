@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Xunit
-
 ' One class: every test goes through the shared Siken_ fields of c_m_01_kaigo, and xunit runs
 ' separate classes in parallel.
 Public Class KaigoLookupTests
