@@ -860,9 +860,8 @@ Partial Module c_02_Sien_kaigo
             If com = 2 Then
                 GoTo comatibility_skip_kaigo_sien
             End If
-            ' This stem states no count to choose. The flags on 1, 3 and 4 still yield the key
-            ' "134".
-            ret = "<! 0 ->要介護者Aさんが、長男Bさんから「早くいなくなってくれ。」などと罵倒されていると訪問介護員から連絡があった。"
+            ' The flags on 1, 3 and 4 yield the key "134" for this "choose three" question.
+            ret = "<! 0 ->要介護者Aさんが、長男Bさんから「早くいなくなってくれ。」などと罵倒されていると訪問介護員から連絡があった。介護支援専門員の対応として、より適切なものはどれか。３つ選べ。"
             Ch_data(0) = "<!- 1 On -->Bさんの行為は心理的虐待に当たる可能性があるため、今後の対応について地域包括支援センターに相談した。"
             Ch_data(1) = "<!- 2 Off -->「Bさんに虐待されているのですか。」とAさんに尋ねた。"
             Ch_data(2) = "<!- 3 On -->その訪問介護員及びAさんが利用している他のサービス提供者から、AさんとBさんとの関係に関する情報を収集した。"

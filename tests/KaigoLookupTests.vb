@@ -66,6 +66,17 @@ Public Class KaigoLookupTests
         Assert.Equal(subject, c_m_01_kaigo.c_03_kaigo(2, mm, ""))
     End Sub
 
+    ' The question asks for as many choices as it has On markers, so as many as the answer digits.
+    <Theory>
+    <InlineData(104023)>
+    <InlineData(108048)>
+    Public Sub QuestionAsksForAsManyChoicesAsTheAnswerHolds(mm As Long)
+        Dim asked As Match = Regex.Match(c_m_01_kaigo.c_03_kaigo(1, mm, ""), "(\d)つ選べ")
+
+        Assert.True(asked.Success)
+        Assert.Equal(CInt(Char.GetNumericValue(asked.Groups(1).Value, 0)), c_m_01_kaigo.c_03_kaigo(3, mm, "").Length)
+    End Sub
+
     <Fact>
     Public Sub AnswerOnlyLeavesThePreviousPage()
         Dim page As String = c_m_01_kaigo.c_03_kaigo(1, 108001, "")
