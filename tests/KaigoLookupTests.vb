@@ -70,6 +70,7 @@ Public Class KaigoLookupTests
     <Theory>
     <InlineData(104023)>
     <InlineData(108048)>
+    <InlineData(109021)>
     Public Sub QuestionAsksForAsManyChoicesAsTheAnswerHolds(mm As Long)
         Dim asked As Match = Regex.Match(c_m_01_kaigo.c_03_kaigo(1, mm, ""), "(\d)つ選べ")
 
