@@ -1,5 +1,4 @@
 Module c_m_01_kaigo
-    Dim ID_pr As String
 
     Public Siken_no As Long
     Public Siken_naiyo As String
@@ -13,11 +12,8 @@ Module c_m_01_kaigo
     ''' </summary>
     Public Function c_03_kaigo(com As Long, mm As Long, St As String) As String
         Dim kotae As String = "?"
-        Dim side As String
         Dim r_Kotae As String
 
-        side = ""
-        side = side.PadLeft(10, "a"c)
         ' mm is 1YYNNN: 112005 is 2012, question 5. Only questions 001 to 060 of 2003 to 2012
         ' match, so any other code returns "?".
         If 112001 <= mm And mm <= 112060 Then
@@ -111,4 +107,3 @@ Module c_m_01_kaigo
 
     'Module end
 End Module
-'namespace end
