@@ -7,32 +7,30 @@ Partial Module c_02_Sien_kaigo
     '機能   ：2004年（平成16年） 介護サービス基礎
     '************************************************************************************************
     Function c_2004_kaigo_sien(ByVal com As Long, ByVal mm As Long, ByVal St As String) As String
-        ' retsu holds the InStr position and is 0 when "On" is absent.
-        Dim i As Long, retsu As Long
+        Dim i As Long
         ' There are five choices, indexes 0 to 4. The answer loop and the five list items below
         ' both assume exactly five.
         Dim naiyo(4) As String
-        Dim buf_Ins As String
-        Dim ToiNaiyo As String, Kanji As String
-        Dim Toi As String, Komon As String, WW As String
+        Dim ToiNaiyo As String, Kotae As String
+        Dim Toi As String, Bunya As String
 
 
         c_2004_kaigo_sien = "?"
         ' "?" stays as the subject area for any number outside the four ranges below.
-        Komon = "?"
+        Bunya = "?"
 
         ' These four ranges alone decide the subject area returned for com = 2 and stored in
         ' Siken_Kubun. They cover 25, 15, 5 and 15 questions, 60 in all. Keep the label set inside
         ' each Case in step with them when questions are added or moved.
-        If mm >= 104001 And mm <= 104025 Then Komon = "介護支援分野"
-        If mm >= 104026 And mm <= 104040 Then Komon = "保健医療サービス分野"
-        If mm >= 104041 And mm <= 104045 Then Komon = "保健医療サービス分野総合"
-        If mm >= 104046 And mm <= 104060 Then Komon = "福祉サービス分野"
+        If mm >= 104001 And mm <= 104025 Then Bunya = "介護支援分野"
+        If mm >= 104026 And mm <= 104040 Then Bunya = "保健医療サービス分野"
+        If mm >= 104041 And mm <= 104045 Then Bunya = "保健医療サービス分野総合"
+        If mm >= 104046 And mm <= 104060 Then Bunya = "福祉サービス分野"
 
-        c_2004_kaigo_sien = Komon
+        c_2004_kaigo_sien = Bunya
         ' This is stored before the mode check, so Siken_Kubun is updated on every call, with "?"
         ' for a number outside the ranges.
-        c_m_01_kaigo.Siken_Kubun = Komon
+        c_m_01_kaigo.Siken_Kubun = Bunya
 
         ' With com = 2 only the subject area is wanted. Nothing below runs, so Siken_Kotae and
         ' Siken_naiyo are left unchanged.
@@ -47,10 +45,10 @@ Partial Module c_02_Sien_kaigo
             ' Numbers 104001 to 104025 belong to the first range above and all carry 介護支援分野.
             Case 104001
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 ' The "<! 0 ->" marker in Toi is never scanned, so only the choices affect the
@@ -66,10 +64,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104002
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 ' Choices 1 and 5 are marked On, giving "15" for this "choose two" question.
@@ -83,10 +81,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104003
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護保険制度における都道府県の役割について正しいものはどれか。２つ選べ。"
@@ -99,10 +97,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104004
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 ' Choices 1, 2 and 5 are marked On, giving "125".
@@ -116,10 +114,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104005
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護保険の被保険者について正しいものはどれか。２つ選べ。"
@@ -132,10 +130,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104006
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護保険の保険給付について正しいものはどれか。２つ選べ。"
@@ -148,10 +146,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104007
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->居宅介護支援の介護報酬について正しいものはどれか。３つ選べ。"
@@ -164,10 +162,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104008
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->居宅介護サービス費等区分支給限度基準額について正しいものはどれか。２つ選べ。"
@@ -180,10 +178,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104009
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->事業者及び施設について正しいものはどれか。３つ選べ。"
@@ -196,10 +194,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104010
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->居宅サービス事業所の指定について正しいものはどれか。３つ選べ。"
@@ -212,10 +210,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104011
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->指定居宅介護支援事業者について正しいものはどれか。３つ選べ。"
@@ -228,10 +226,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104012
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護保険施設の介護支援専門員について正しいものはどれか。２つ選べ。"
@@ -244,10 +242,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104013
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->第1号被保険者の介護保険料について正しいものはどれか。２つ選べ。"
@@ -260,10 +258,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104014
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護保険法上、国民健康保険団体連合会が行うことのできる介護保険事業関係業務はどれか。３つ選べ。"
@@ -276,10 +274,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104015
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->要介護認定について正しいものはどれか。２つ選べ。"
@@ -292,10 +290,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104016
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護保険における特定疾病として正しいものはどれか。３つ選べ。"
@@ -308,10 +306,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104017
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護認定審査会について正しいものはどれか。２つ選べ。"
@@ -324,10 +322,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104018
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->A市に住んでいるBさん（76歳）は、介護保険サービスを受けるため、9月15日に要介護認定の申請を行い、10月30日に認定結果の通知が届いた。一連の手続きについて正しいものはどれか。３つ選べ。"
@@ -340,10 +338,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104019
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護支援専門員の基本姿勢として適切なものはどれか。２つ選べ。"
@@ -356,10 +354,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104020
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護支援専門員の業務について適切なものはどれか。３つ選べ。"
@@ -372,10 +370,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104021
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->正しいものはどれか。３つ選べ。"
@@ -388,10 +386,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104022
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->Aさん（88歳）は訪問介護と通所介護を利用しているが、寝たきりの状態で、長年にわたって同居の息子夫婦の介護を受けてきた。Aさんが利用している訪問介護事業所から、最近、あざができていることが多いと連絡を受けた。介護支援専門員の対応として、より適切なものはどれか。３つ選べ。"
@@ -404,10 +402,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104023
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->Aさん（85歳）は要介護1で、夫（88歳）と2人暮らしであり、平屋建ての自宅に住んでいる。介護支援専門員の対応として、より適切なものはどれか。３つ選べ。"
@@ -420,10 +418,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104024
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->Aさんは経験の浅い介護支援専門員である。娘夫婦と同居している利用者Bさん（78歳）について、とりあえず、居宅サービス計画原案を作ったものの、内容についてBさんは納得していない。Aさんの対応として、より適切なものはどれか。３つ選べ。"
@@ -436,10 +434,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104025
 
-                Komon = ""
-                Komon = Komon & "介護支援分野"
+                Bunya = ""
+                Bunya = Bunya & "介護支援分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->Aさん（73歳）は脳梗塞で入院し、現在リハビリテーション中であるが、1ヵ月後の退院が決まった。Aさんは、軽度の片麻痺が残り、ひとり暮らしのため在宅生活への不安が大きい。Aさんからの依頼により要介護認定の申請援助を行うとともに、病院の医療ソーシャルワーカーも含めて退院後の生活や居宅サービス計画について検討した。介護支援専門員の対応として、より適切なものはどれか。３つ選べ。"
@@ -454,10 +452,10 @@ Partial Module c_02_Sien_kaigo
             ' above.
             Case 104026
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->次の検査値のうち、加齢に伴って変化しにくいものはどれか。２つ選べ。"
@@ -470,10 +468,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104027
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->高齢者によくみられる状態及び症状について適切なものはどれか。２つ選べ。"
@@ -486,10 +484,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104028
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->脳血管障害について適切なものはどれか。３つ選べ。"
@@ -502,10 +500,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104029
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->高齢者の失禁について適切なものはどれか。３つ選べ。"
@@ -518,10 +516,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104030
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->高齢者の口腔ケアについて適切なものはどれか。３つ選べ。"
@@ -534,10 +532,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104031
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->リハビリテーションについて適切なものはどれか。３つ選べ。"
@@ -550,10 +548,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104032
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->認知症について適切なものはどれか。３つ選べ。"
@@ -566,10 +564,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104033
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->薬剤について適切なものはどれか。３つ選べ。"
@@ -582,10 +580,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104034
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->在宅での医療管理について適切なものはどれか。３つ選べ。"
@@ -598,10 +596,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104035
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->高齢者虐待について適切なものはどれか。２つ選べ。"
@@ -614,10 +612,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104036
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->適切なものはどれか。３つ選べ。"
@@ -630,10 +628,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104037
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護保険における通所リハビリテーションについて正しいものはどれか。３つ選べ。"
@@ -646,10 +644,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104038
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護保険における訪問リハビリテーションについて適切なものはどれか。２つ選べ。"
@@ -662,10 +660,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104039
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護老人保健施設について正しいものはどれか。３つ選べ。"
@@ -678,10 +676,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104040
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護療養型医療施設について正しいものはどれか。２つ選べ。"
@@ -696,10 +694,10 @@ Partial Module c_02_Sien_kaigo
             ' Numbers 104041 to 104045 form the five-question 保健医療サービス分野総合 range.
             Case 104041
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野総合"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野総合"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->適切なものはどれか。３つ選べ。"
@@ -712,10 +710,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104042
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野総合"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野総合"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->適切なものはどれか。２つ選べ。"
@@ -728,10 +726,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104043
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野総合"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野総合"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->適切なものはどれか。３つ選べ。"
@@ -744,10 +742,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104044
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野総合"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野総合"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->居宅療養管理指導について正しいものはどれか。３つ選べ。"
@@ -760,10 +758,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104045
 
-                Komon = ""
-                Komon = Komon & "保健医療サービス分野総合"
+                Bunya = ""
+                Bunya = Bunya & "保健医療サービス分野総合"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護保険の給付の対象となり得る訪問看護はどれか。３つ選べ。"
@@ -778,10 +776,10 @@ Partial Module c_02_Sien_kaigo
             ' above.
             Case 104046
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->ソーシャルグループワーク（集団援助技術）について、より適切なものはどれか。３つ選べ。"
@@ -794,10 +792,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104047
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->インテーク面接（相談援助の導入時における受付面接）における留意点について、より適切なものはどれか。２つ選べ。"
@@ -810,10 +808,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104048
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->高齢の妻の介護をしている夫Aさん（80歳）は、「他人の世話にはならない」として、妻に対する介護保険サービスの利用を拒否している。Aさんに対する地域包括支援センターのソーシャルワーカーのコミュニケーション技術として、より適切なものはどれか。２つ選べ。"
@@ -826,10 +824,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104049
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->コミュニティワーク（地域援助技術）について、より適切なものはどれか。３つ選べ。"
@@ -842,10 +840,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104050
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->Aさん（78歳）には、軽度の認知症がある。Aさんに対する介護支援専門員のかかわり方として、より適切なものはどれか。２つ選べ。"
@@ -858,10 +856,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104051
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->指定訪問介護について正しいものはどれか。３つ選べ。"
@@ -874,10 +872,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104052
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->短期入所生活介護について適切なものはどれか。３つ選べ。"
@@ -890,10 +888,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104053
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->認知症対応型共同生活介護について適切なものはどれか。２つ選べ。"
@@ -906,10 +904,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104054
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->福祉用具について適切なものはどれか。３つ選べ。"
@@ -922,10 +920,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104055
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->住宅改修費の支給対象となるものについて正しいものはどれか。３つ選べ。"
@@ -938,10 +936,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104056
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護老人福祉施設における施設サービス計画の作成について、より適切なものはどれか。２つ選べ。"
@@ -954,10 +952,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104057
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->介護支援専門員が活用する社会資源について適切なものはどれか。２つ選べ。"
@@ -970,10 +968,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104058
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->（新作問題）地域包括支援センターについて適切なものはどれか。３つ選べ。"
@@ -986,10 +984,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104059
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->高齢者虐待について、より適切なものはどれか。３つ選べ。"
@@ -1003,10 +1001,10 @@ Partial Module c_02_Sien_kaigo
 
             Case 104060
 
-                Komon = ""
-                Komon = Komon & "福祉サービス分野"
+                Bunya = ""
+                Bunya = Bunya & "福祉サービス分野"
 
-                c_2004_kaigo_sien = Komon
+                c_2004_kaigo_sien = Bunya
                 If com = 2 Then Exit Function
 
                 Toi = "<! 0 ->成年後見制度について正しいものはどれか。３つ選べ。"
@@ -1027,7 +1025,7 @@ Partial Module c_02_Sien_kaigo
 
         ' The answer string is rebuilt from empty on each call, so digits from a previous question
         ' never carry over.
-        Kanji = ""
+        Kotae = ""
 
         '配列のnaiyo(0)～(4)を調べる
         For i = 0 To 4
@@ -1035,21 +1033,19 @@ Partial Module c_02_Sien_kaigo
             ' InStr compares in binary, case-sensitive mode here because no Option Compare is set.
             ' It searches the whole choice string, not just the leading marker. So a choice counts
             ' as correct whenever "On" appears anywhere in it, and "Off" never matches.
-            retsu = InStr(naiyo(i), "On")
-
             ' The index i is zero-based, so i + 1 is the choice number shown to the user. For
             ' example, 104001 marks choices 3, 4 and 5 and builds "345". The digits always come
             ' out in ascending order, and a question with no On marker gives "".
-            If retsu > 0 Then Kanji = Kanji & CStr(i + 1) '文字列をつなげる
+            If InStr(naiyo(i), "On") > 0 Then Kotae = Kotae & (i + 1) '文字列をつなげる
 
         Next
 
         ' The return value is overwritten here. From this point the function returns the answer
         ' digits instead of the subject area, and with com = 3 this is the final result.
-        c_2004_kaigo_sien = Kanji
+        c_2004_kaigo_sien = Kotae
         ' This is stored for every number from 104001 to 104060 unless com = 2, so the answer key
         ' is kept even when the HTML is built afterwards.
-        c_m_01_kaigo.Siken_Kotae = Kanji
+        c_m_01_kaigo.Siken_Kotae = Kotae
 
         ' On this path Siken_naiyo is not rebuilt and still holds the page from an earlier call.
         If com = 3 Then Exit Function '答え合わせの時はジャンプ
