@@ -11,15 +11,14 @@ Partial Module c_02_Sien_kaigo
     ''' written as a side effect.
     ''' </summary>
     Function c_2009_kaigo_sien(ByVal com As Long, ByVal mm As Long, ByVal St As String) As String
-        ' SS holds the value the call will return. It is reassigned at each stage, so only the
+        ' Kekka holds the value the call will return. It is reassigned at each stage, so only the
         ' last assignment on the path actually taken counts.
-        Dim SS As String
-        Dim n As Long
+        Dim Kekka As String
         ' Both names are Strings. Ko_Mon(4) has five slots, indices 0 to 4, one per statement in
         ' display order.
         Dim Dai_mon, Ko_Mon(4) As String
 
-        SS = "?"
+        Kekka = "?"
 
         Dim MM_Bun_Ya As String
         MM_Bun_Ya = ""
@@ -29,26 +28,26 @@ Partial Module c_02_Sien_kaigo
         If mm >= 109026 And mm <= 109040 Then MM_Bun_Ya = "保健医療サービス分野"
         ' For 109041–109045 this sets the label ending in 総合, and that is the value Siken_Kubun
         ' and a com = 2 call get. The blocks for these numbers later write 保健医療サービス分野, but only
-        ' into MM_Bun_Ya and SS, after Siken_Kubun is already set. SS is then replaced by the key
+        ' into MM_Bun_Ya and Kekka, after Siken_Kubun is already set. Kekka is then replaced by the key
         ' or the HTML.
         If mm >= 109041 And mm <= 109045 Then MM_Bun_Ya = "保健医療サービス分野総合"
         If mm >= 109046 And mm <= 109060 Then MM_Bun_Ya = "福祉サービス分野"
-        SS = MM_Bun_Ya
+        Kekka = MM_Bun_Ya
         ' Set on every call, before com is looked at, including out-of-range mm, which stores "".
         Siken_Kubun = MM_Bun_Ya
         ' com = 2 asks only for the subject area. It leaves before any question text is set, so it
         ' returns the range label above. Because of this, none of the com = 2 checks inside the
         ' blocks below are ever true.
-        If com = 2 Then GoTo cho_2010_kaigo
+        If com = 2 Then GoTo Lbl_end
         ' Each block compares mm with one question number and, on a mismatch, jumps to the next
         ' block's label. A lookup therefore walks the blocks in order until one matches. A new
         ' block must be linked into this chain: the previous block's mismatch jump points to it,
         ' and its own jump points to the label that followed.
-        If mm <> 109001 Then GoTo L2009_001
+        If mm <> 109001 Then GoTo Lbl_109002
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         ' The "<! 0 ->" prefix is hidden in the page the same way as the statement markers.
         ' Dai_mon is never searched for the key.
         Dai_mon = "<! 0 ->介護保険制度以前の高齢者保健福祉サービスについて、より適切なものはどれか。3つ選べ。"
@@ -64,14 +63,14 @@ Partial Module c_02_Sien_kaigo
         Ko_Mon(4) = "<!- 5 Off -->特別養護老人ホームへの入所は措置であったため、著しい高所得者は入所資格がなかった。"
         ' The question has been found, so skip the remaining comparisons and go straight to the
         ' shared key and page code.
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_001:
-        If mm <> 109002 Then GoTo L2009_002
+Lbl_109002:
+        If mm <> 109002 Then GoTo Lbl_109003
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->次の記述のうち正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->平成１９年国民生活基礎調査によれば６５歳以上の者のいる世帯では、単独世帯と夫婦のみの世帯の合計が半数以上を占める。"
@@ -79,14 +78,14 @@ L2009_001:
         Ko_Mon(2) = "<!- 3 On -->家族が介護の携わる事によって失う機会費用は社会全体で相当な額に上る。"
         Ko_Mon(3) = "<!- 4 On -->介護保険事業報告によれば、要支援・要介護認定者数は、平成１６年度以降４００万人を超えている。"
         Ko_Mon(4) = "<!- 5 Off -->介護保険事業状況報告によれば、居宅サービス利用者は、未だ１００人台にとどまっている。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_002:
-        If mm <> 109003 Then GoTo L2009_003
+Lbl_109003:
+        If mm <> 109003 Then GoTo Lbl_109004
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->社会保障について正しいのはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->社会保障制度審議会の１９５０（昭和２５）年報告では、老齢の者の介護費用について経済保障の途を講ずべきとされた。"
@@ -94,14 +93,14 @@ L2009_002:
         Ko_Mon(2) = "<!- 3 Off -->高齢者福祉は社会保障の範囲には含まれない。"
         Ko_Mon(3) = "<!- 4 On -->公的扶助である生活保護も、社会保障制度の範囲に含まれる。"
         Ko_Mon(4) = "<!- 5 On -->かつての老人保健法に基づく「医療等」は、医療保険の保険者の共同事業であるので社会保険に含まれる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_003:
-        If mm <> 109004 Then GoTo L2009_004
+Lbl_109004:
+        If mm <> 109004 Then GoTo Lbl_109005
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護保険制度の創設に関する平成8年の老人保健福祉審議会報告の内容について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->必要な場合には、行政による措置を行う事が重要とされた。"
@@ -109,14 +108,14 @@ L2009_003:
         Ko_Mon(2) = "<!- 3 On -->ケアプラン作成の一連の手順は、要介護認定と連動して行うなどにより迅速かつ効率的な仕組みとすることが重要とされた。"
         Ko_Mon(3) = "<!- 4 Off -->ケアプラン作成は、介護保険制度の枠内で行うものであるから、近隣の協力など保険給付の対象とならないサポートは盛り込まないことが適当とされた。"
         Ko_Mon(4) = "<!- 5 On -->施設入所者については、退所計画を作成する事が適当とされた。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_004:
-        If mm <> 109005 Then GoTo L2009_005
+Lbl_109005:
+        If mm <> 109005 Then GoTo Lbl_109006
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護保険の給付に優先するものとして正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->労働災害補償保険法"
@@ -124,14 +123,14 @@ L2009_004:
         Ko_Mon(2) = "<!- 3 On -->戦傷病者特別援護法"
         Ko_Mon(3) = "<!- 4 Off -->生活保護"
         Ko_Mon(4) = "<!- 5 On -->地方公務員災害補償法"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_005:
-        If mm <> 109006 Then GoTo L2009_006
+Lbl_109006:
+        If mm <> 109006 Then GoTo Lbl_109007
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護保険給付について正しいものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->所得額にかかわらず一定の自己負担上限額を設け、高額介護サービス費を支給する。"
@@ -139,14 +138,14 @@ L2009_005:
         Ko_Mon(2) = "<!- 3 On -->刑事施設、労役場等に拘禁された者については、その期間に係る介護給付等は行わない。"
         Ko_Mon(3) = "<!- 4 Off -->市町村は、介護給付費の算定に関する基準を定めようとするときは、議会の承認を得なければならない。"
         Ko_Mon(4) = "<!- 5 Off -->居宅サービス計画費の支給は、被保険者があらかじめ居宅介護支援を受ける旨を市町村に届け出なくても、現物給付化される。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_006:
-        If mm <> 109007 Then GoTo L2009_007
+Lbl_109007:
+        If mm <> 109007 Then GoTo Lbl_109008
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護保険事業計画について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->都道府県介護保険事業支援計画において、介護専用型特定施設入居者生活介護に係る必要利用定員総数が定められる。"
@@ -154,14 +153,14 @@ L2009_006:
         Ko_Mon(2) = "<!- 3 On -->市町村が介護保険事業計画を定める時は、あらかじめ都道府県の意見を聴かなければならない。"
         Ko_Mon(3) = "<!- 4 On -->市町村介護保険事業計画及び都道府県介護保険事業支援計画は３年を一期として定める。"
         Ko_Mon(4) = "<!- 5 Off -->市町村は、介護保険事業計画において保険料を定めなければならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_007:
-        If mm <> 109008 Then GoTo L2009_008
+Lbl_109008:
+        If mm <> 109008 Then GoTo Lbl_109009
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護保険の第二号被保険者に係る保険料で負担するものとして正しいものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->包括的支援事業に要する費用"
@@ -169,14 +168,14 @@ L2009_007:
         Ko_Mon(2) = "<!- 3 On -->施設等給付費"
         Ko_Mon(3) = "<!- 4 Off -->市町村特別給付に要する費用"
         Ko_Mon(4) = "<!- 5 On -->介護予防事業に要する費用"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_008:
-        If mm <> 109009 Then GoTo L2009_009
+Lbl_109009:
+        If mm <> 109009 Then GoTo Lbl_109010
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->地域支援事業について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->包括的支援事業は第一号保険者及び第二号保険者を対象とした事業である。"
@@ -184,14 +183,14 @@ L2009_008:
         Ko_Mon(2) = "<!- 3 Off -->地域支援事業の利用料は原則として都道府県ごとに定められる。"
         Ko_Mon(3) = "<!- 4 Off -->介護予防事業は第二号保険者も対象としている。"
         Ko_Mon(4) = "<!- 5 On -->包括的支援事業の委託を受けた法人は、地域包括支援センターを設置することができる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_009:
-        If mm <> 109010 Then GoTo L2009_010
+Lbl_109010:
+        If mm <> 109010 Then GoTo Lbl_109011
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->地域包括支援センターについて正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->地域包括支援センターは、特定高齢者の把握に関する事業など包括的支援事業以外の事業を行うことも認められている。"
@@ -199,14 +198,14 @@ L2009_009:
         Ko_Mon(2) = "<!- 3 Off -->地域包括支援センターは、総合相談・支援事業に限って在宅介護支援センターに委託できる。"
         Ko_Mon(3) = "<!- 4 Off -->地域包括支援センターの適切な運営を確保するため、地域包括支援センター運営協議会を都道府県に設置する。"
         Ko_Mon(4) = "<!- 5 On -->地域包括支援センターが指定介護予防支援の業務を行う場合には、市町村の指定を受ける必要がある。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_010:
-        If mm <> 109011 Then GoTo L2009_011
+Lbl_109011:
+        If mm <> 109011 Then GoTo Lbl_109012
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護サービス情報の公開制度について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->介護サービスの提供実績に関する公開は含まれない。"
@@ -214,14 +213,14 @@ L2009_010:
         Ko_Mon(2) = "<!- 3 On -->都道府県知事は、報告内容の調査事務をあらかじめ指定を受けた指定調査機関に行わせることができる。"
         Ko_Mon(3) = "<!- 4 On -->指定調査機関の調査員は、都道府県知事が作成する調査員名簿に登録されている者でなければならない"
         Ko_Mon(4) = "<!- 5 On -->指定情報公表センターの行う情報公表にかかる手数料は、都道府県の条例で定めるところにより徴収できる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_011:
-        If mm <> 109012 Then GoTo L2009_012
+Lbl_109012:
+        If mm <> 109012 Then GoTo Lbl_109013
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->国民健康保険団体連合会について正しいものはどれか。"
 
         Ko_Mon(0) = "<!- 1 Off -->都道府県知事から委託を受けて、介護報酬の審査・支払業務を行っている。"
@@ -229,14 +228,14 @@ L2009_011:
         Ko_Mon(2) = "<!- 3 On -->介護サービス事業者に対し必要な指導及び助言を行う。"
         Ko_Mon(3) = "<!- 4 Off -->介護サービス事業者の指定取り消しを行う権限を有する。"
         Ko_Mon(4) = "<!- 5 On -->市町村から委託を受けて第三者行為求償事務を行う。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_012:
-        If mm <> 109013 Then GoTo L2009_013
+Lbl_109013:
+        If mm <> 109013 Then GoTo Lbl_109014
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->苦情処理について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->国民健康保険団体連合会は、市町村から委託を受けて苦情処理を行う。"
@@ -244,14 +243,14 @@ L2009_012:
         Ko_Mon(2) = "<!- 3 On -->国民健康保険団体連合会は、書面による苦情申立てが困難な場合には口頭による申出も受け付ける。"
         Ko_Mon(3) = "<!- 4 Off -->指定居宅介護支援事業者は、介護サービス事業者についての国民健康保険団体連合会への苦情の申立てに関し、援助を行ってはならない。"
         Ko_Mon(4) = "<!- 5 On -->指定居宅介護支援事業者は、事務所に苦情処理体制を掲示しなければならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_013:
-        If mm <> 109014 Then GoTo L2009_014
+Lbl_109014:
+        If mm <> 109014 Then GoTo Lbl_109015
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->要介護認定について正しいものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->市町村は、新規認定に係る調査を地域包括支援センターに委託できる。"
@@ -259,14 +258,14 @@ L2009_013:
         Ko_Mon(2) = "<!- 3 Off -->要介護認定の効力は、要介護状態になった日に遡って生じる。"
         Ko_Mon(3) = "<!- 4 On -->特定疾病には、糖尿病性腎症及び糖尿病性網膜症が含まれている。"
         Ko_Mon(4) = "<!- 5 On -->介護認定審査会の合議体を構成する委員の定数は、市町村が定める。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_014:
-        If mm <> 109015 Then GoTo L2009_015
+Lbl_109015:
+        If mm <> 109015 Then GoTo Lbl_109016
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->要介護認定について正しいものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->認定申請に当たっては、家族による代理申請や民生委員及び社会保険労務士による申請代行ができる。"
@@ -274,14 +273,14 @@ L2009_014:
         Ko_Mon(2) = "<!- 3 Off -->市町村が共同設置した介護認定審査会の業務は、認定調査及び審査・判定である。"
         Ko_Mon(3) = "<!- 4 Off -->認定調査の調査票は、基本調査と特記事項からなり、具体的な調査項目及び様式は、保険者である市町村の条例に定められている。"
         Ko_Mon(4) = "<!- 5 Off -->更新認定は、更新前の要介護認定の有効期間満了日まで遡って効力を生じる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_015:
-        If mm <> 109016 Then GoTo L2009_016
+Lbl_109016:
+        If mm <> 109016 Then GoTo Lbl_109017
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->居宅介護支援の内容について正しいものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->居宅サービス計画の記載事項には、サービスを提供する上での留意事項は含まれない。"
@@ -289,14 +288,14 @@ L2009_015:
         Ko_Mon(2) = "<!- 3 Off -->指定居宅介護支援事業者は、サービス提供責任者を置かなければならない。"
         Ko_Mon(3) = "<!- 4 Off -->居宅要介護者が施設への入所が必要になった場合には、担当の介護支援専門員は、施設の紹介を市町村に依頼するのが原則である。"
         Ko_Mon(4) = "<!- 5 On -->課題分析標準項目には、ＩＡＤＬが含まれる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_016:
-        If mm <> 109017 Then GoTo L2009_017
+Lbl_109017:
+        If mm <> 109017 Then GoTo Lbl_109018
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護支援専門員の基本姿勢として、より適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->介護支援専門員は、感受性、観察力、洞察力をもって要介護者等の人権を擁護する。"
@@ -304,14 +303,14 @@ L2009_016:
         Ko_Mon(2) = "<!- 3 On -->介護支援専門員は、自己覚知に努め、自らの感情や行動をコントロールできるようになることが重要である。"
         Ko_Mon(3) = "<!- 4 Off -->公平性とは、要介護者等に均等にサービスを配分することである。"
         Ko_Mon(4) = "<!- 5 Off -->要介護４以上の利用者の場合には、自立支援よりも安静を優先する。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_017:
-        If mm <> 109018 Then GoTo L2009_018
+Lbl_109018:
+        If mm <> 109018 Then GoTo Lbl_109019
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->ケアマネジメントについて、より適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->利用者の社会との関わりへの支援は、含まれない。"
@@ -319,14 +318,14 @@ L2009_017:
         Ko_Mon(2) = "<!- 3 Off -->在宅生活の継続において家族の存在は大きいので、家族の考えを優先していくのがよい。"
         Ko_Mon(3) = "<!- 4 On -->家族の介護力をアセスメントし、その能力を高めていくことが必要になる。"
         Ko_Mon(4) = "<!- 5 On -->利用者に代わって、保険者等に苦情を訴える支援を行うことがある。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_018:
-        If mm <> 109019 Then GoTo L2009_019
+Lbl_109019:
+        If mm <> 109019 Then GoTo Lbl_109020
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->指定居宅介護支援事業者について正しいものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->指定の取り消しを受けた場合は、法に定める期間の経過後でないと再度指定を受けられない。"
@@ -334,14 +333,14 @@ L2009_018:
         Ko_Mon(2) = "<!- 3 Off -->利用者が他の介護支援事業者の利用を希望する場合は、当該事業者に対し、「居宅介護支援経過」のみを交付すればよい。"
         Ko_Mon(3) = "<!- 4 Off -->利用者が訪問看護の利用を希望している場合は、主治の医師、歯科医師又は薬剤師の意見を求めるよう、介護支援専門員に指示しなければならない。"
         Ko_Mon(4) = "<!- 5 On -->利用申込者が他の指定居宅介護支援事業者にも併せて指定居宅介護支援を依頼していることが明らかな場合は、居宅介護支援の提供を拒むことができる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_019:
-        If mm <> 109020 Then GoTo L2009_020
+Lbl_109020:
+        If mm <> 109020 Then GoTo Lbl_109021
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->居宅介護支援について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->指定居宅介護支援事業所の管理者は、介護支援専門員でなければならない。"
@@ -349,14 +348,14 @@ L2009_019:
         Ko_Mon(2) = "<!- 3 Off -->指定居宅介護支援事業者は、利用の申し込みがあった場合には、市町村に申込者の被保険者資格の確認を行わなければならない。"
         Ko_Mon(3) = "<!- 4 On -->介護支援専門員は、初回訪問時又は利用者若しくはその家族から求められたときには、身分を証明する書類を提示しなければならない。"
         Ko_Mon(4) = "<!- 5 On -->利用者の日常生活全般を支援する観点から、地域住民の自発的な活動によるサービスを居宅サービス計画上に位置づけるよう努めなければならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_020:
-        If mm <> 109021 Then GoTo L2009_021
+Lbl_109021:
+        If mm <> 109021 Then GoTo Lbl_109022
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護予防支援について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->指定介護予防支援事業者が業務の一部を委託できる者は、指定居宅介護支援事業者に限られる。"
@@ -364,14 +363,14 @@ L2009_020:
         Ko_Mon(2) = "<!- 3 On -->指定介護予防支援事業者は、委託先の事業者が作成した介護予防サービス計画原案を確認しなければならない。"
         Ko_Mon(3) = "<!- 4 On -->介護予防サービス計画に特定介護予防福祉用具販売を位置づける場合は、サービス担当者会議を開催しその利用の妥当性を検討しなければならない。"
         Ko_Mon(4) = "<!- 5 Off -->介護予防サービス計画に盛り込むサービスの種類は、予防の視点から保健師が選択し、決定する。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_021:
-        If mm <> 109022 Then GoTo L2009_022
+Lbl_109022:
+        If mm <> 109022 Then GoTo Lbl_109023
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->地域密着型サービスにおける介護支援について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->小規模多機能型居宅介護事業者の介護支援専門員は、登録された利用者の居宅サービス計画及び小規模多機能多型居宅介護計画の作成を行う。"
@@ -379,14 +378,14 @@ L2009_021:
         Ko_Mon(2) = "<!- 3 Off -->認知症対応型共同生活介護計画の作成に当たっては、利用者の同意が義務づけられていない。"
         Ko_Mon(3) = "<!- 4 Off -->地域密着型介護老人福祉施設の介護支援専門員は、入所者が常時の介護が必要となった場合には、介護老人福祉施設への入所をすすめなければならない。"
         Ko_Mon(4) = "<!- 5 On -->小規模多機能型居宅介護計画は、利用者の心身の状況、希望及びその置かれている環境を踏まえて、他の従業者と協議の上、作成される。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_022:
-        If mm <> 109023 Then GoTo L2009_023
+Lbl_109023:
+        If mm <> 109023 Then GoTo Lbl_109024
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->「一人暮らしのお年寄りで、最近になって物忘れが激しくなり、地域で孤立している人がいる。なんとか介護サービスを受けるところまでは同意を得たが、難しい人で、今後どのように対応したらよいか悩んでいる」と、事情を詳しく知っている民生委員Ａ氏から相談があった。介護支援専門員の対応として、より適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->民生委員Ａ氏から聞いた情報をもとに、あらかじめケアプラン原案を作ってからアセスメントをするために訪問した。"
@@ -394,14 +393,14 @@ L2009_022:
         Ko_Mon(2) = "<!- 3 On -->本人の意向を確認するために訪問したが、玄関を開けてくれないので、本人が信頼している民生委員Ａ氏に同行を頼んだ。"
         Ko_Mon(3) = "<!- 4 Off -->玄関を開けたとたんにごみの異臭がしたので、アセスメントをしないで、とりあえず訪問介護を導入するケアプランを作成し、訪問介護員に掃除を頼んだ。"
         Ko_Mon(4) = "<!- 5 On -->何度か訪問したが、支援困難と判断し、地域包括支援センターに助言を求めた。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_023:
-        If mm <> 109024 Then GoTo L2009_024
+Lbl_109024:
+        If mm <> 109024 Then GoTo Lbl_109025
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->Ａさん（82歳）は、夫を亡くして以来、近くに住む息子の頻繁な訪問を頼りにしながら、通所介護を利用し、一人暮らしを続けていた。ところが、最近、軽い脳梗塞を起こして入院した。退院後、またいつか倒れるのではないかと不安をかんじるようになり、有料老人ホームに入居したいとの気持ちを介護支援専門員に打ち明けるようになった。しかし、息子は、入居に反対しているようである。介護支援専門員の対応として、より適切なものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->利用者本位なので、Ａさんが入居を希望している有料老人ホームの介護支援専門員に依頼して、息子を説得させた。"
@@ -409,14 +408,14 @@ L2009_023:
         Ko_Mon(2) = "<!- 3 On -->近くの有料老人ホームをＡさんと息子とともに見学した。"
         Ko_Mon(3) = "<!- 4 Off -->反対する息子の前だとＡさんは入居したいといわないため、入居の希望はそれほど強くないと判断し、しばらく静観することとした。"
         Ko_Mon(4) = "<!- 5 On -->Ａさん宅への訪問の頻度を増やし、息子にも同席を求め、三者で話し合う機会を継続的に持つこととした。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_024:
-        If mm <> 109025 Then GoTo L2009_025
+Lbl_109025:
+        If mm <> 109025 Then GoTo Lbl_109026
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "介護支援分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->Aさん（85歳）は重度の認知症であり、長男家族と同居しながら、訪問介護を利用していた。高熱を出したので別居している長女が付き添って受診したところ、ひどい褥瘡があり、これまでなぜ放置していたのかと医師に注意された。このため、長女が長男に相談せず、一方的に介護療養型医療施設に入院させた。長女は、面倒を見ていなかったと長男を叱責し、介護保険証等を渡すように求めたが拒否された。長女は、今後どのように対応したらよいか、地域包括支援センターに相談した。地域包括支援センターの対応として、より適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->長女の申し立てに従い、長男に対して、長女に関係書類を渡すように説得した。"
@@ -424,14 +423,14 @@ L2009_024:
         Ko_Mon(2) = "<!- 3 On -->今後の対応を検討するため、長男、長女及び介護療養型医療施設の計画担当介護支援専門員を交えて話し合いを持つことにした。"
         Ko_Mon(3) = "<!- 4 Off -->兄弟の財産争いの可能性もあるので、センターは所管外であるとして相談を断った。"
         Ko_Mon(4) = "<!- 5 Off -->地域包括支援センター運営協議会を開催し、方針を決定した。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_025:
-        If mm <> 109026 Then GoTo L2009_026
+Lbl_109026:
+        If mm <> 109026 Then GoTo Lbl_109027
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->検査結果と病態との組み合わせについて正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->CRP(Ｃ反応性蛋白)の上昇------炎症"
@@ -439,14 +438,14 @@ L2009_025:
         Ko_Mon(2) = "<!- 3 Off -->１秒率(ＦＥＶ１.０％)の上昇--------呼吸機能低下"
         Ko_Mon(3) = "<!- 4 On -->血小板の減少-----------------出血傾向"
         Ko_Mon(4) = "<!- 5 On -->血清アルブミン値の低下--------低栄養"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_026:
-        If mm <> 109027 Then GoTo L2009_027
+Lbl_109027:
+        If mm <> 109027 Then GoTo Lbl_109028
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->疾病とその病態との組み合せについて、より適切なものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->十二指腸潰瘍-----------空腹時の腹痛"
@@ -454,14 +453,14 @@ L2009_026:
         Ko_Mon(2) = "<!- 3 On -->脳内出血---------------頭蓋内圧亢進症状"
         Ko_Mon(3) = "<!- 4 Off -->前立腺肥大症-----------排尿回数の減少"
         Ko_Mon(4) = "<!- 5 Off -->異型狭心症-------------運動時の前胸部圧迫感"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_027:
-        If mm <> 109028 Then GoTo L2009_028
+Lbl_109028:
+        If mm <> 109028 Then GoTo Lbl_109029
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->高齢者に多く見られる疾病とその病態との組み合せについて、より適切なものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->パーキンソン病-----------------歩行障害"
@@ -469,14 +468,14 @@ L2009_027:
         Ko_Mon(2) = "<!- 3 On -->大腿動脈の閉塞性動脈硬化症----間欠性跛行"
         Ko_Mon(3) = "<!- 4 Off -->肺結核------------------------呼気延長"
         Ko_Mon(4) = "<!- 5 On -->関節リウマチ-------------------朝の手のこわばり"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_028:
-        If mm <> 109029 Then GoTo L2009_029
+Lbl_109029:
+        If mm <> 109029 Then GoTo Lbl_109030
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->高齢者の疾病等について、より適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->肝硬変の原因で最も多いのは、飲酒である。"
@@ -484,14 +483,14 @@ L2009_028:
         Ko_Mon(2) = "<!- 3 On -->転倒、健忘症状や尿失禁は、薬剤の副作用により引き起こされることがある。"
         Ko_Mon(3) = "<!- 4 Off -->器質的便秘とは、腸管の運動能の低下による腸内容の停留である。"
         Ko_Mon(4) = "<!- 5 On -->めまいは、若年者に比べて、循環器系障害や脳血管障害によることが多い。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_029:
-        If mm <> 109030 Then GoTo L2009_030
+Lbl_109030:
+        If mm <> 109030 Then GoTo Lbl_109031
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->栄養について適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->血液の生化学検査は、体重測定が困難な場合の栄養評価の唯一の方法である。"
@@ -499,14 +498,14 @@ L2009_029:
         Ko_Mon(2) = "<!- 3 On -->保健機能食品とは、健康食品のうち、国が定めた安全性や有効性に関する基準を満たしたものである。"
         Ko_Mon(3) = "<!- 4 Off -->中心静脈栄養法は、経腸栄養法に比べて感染などの合併症が少ない。"
         Ko_Mon(4) = "<!- 5 On -->高齢者の味覚障害では、味を薄く感じることが多い。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_030:
-        If mm <> 109031 Then GoTo L2009_031
+Lbl_109031:
+        If mm <> 109031 Then GoTo Lbl_109032
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->次の記述のうち適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->漢方薬はすべて、公的医療保険の対象とはならない。"
@@ -514,14 +513,14 @@ L2009_030:
         Ko_Mon(2) = "<!- 3 On -->慢性閉塞性肺疾患の主たる原因は、喫煙である。"
         Ko_Mon(3) = "<!- 4 On -->上部消化管出血では、鮮血便ではなくタール便となる。"
         Ko_Mon(4) = "<!- 5 Off -->不眠を訴える高齢者には、飲酒が有効である。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_031:
-        If mm <> 109032 Then GoTo L2009_032
+Lbl_109032:
+        If mm <> 109032 Then GoTo Lbl_109033
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->褥瘡について、より適切なものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->褥瘡は、慢性的な圧迫、湿潤、摩擦、栄養不良が要因とされ、発生には１～２週間かかる。"
@@ -529,14 +528,14 @@ L2009_031:
         Ko_Mon(2) = "<!- 3 On -->褥瘡の発赤がみられた場合には、医療職種と連携を図り、進行を阻止することに最善を尽くす。"
         Ko_Mon(3) = "<!- 4 Off -->褥瘡の発赤部分へのマッサージは、血液の循環を促すので有効である。"
         Ko_Mon(4) = "<!- 5 On -->エアマットレスは、空気をいっぱいにせず、体が底付きしない程度の圧で使用する。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_032:
-        If mm <> 109033 Then GoTo L2009_033
+Lbl_109033:
+        If mm <> 109033 Then GoTo Lbl_109034
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->服薬に関し、より適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->複数の薬剤を継続して服用し、薬剤の副作用が生じた場合には、自分が副作用の原因であると思う薬剤を直ちに減量する。"
@@ -544,14 +543,14 @@ L2009_032:
         Ko_Mon(2) = "<!- 3 Off -->高齢者は腎機能が低下しているため、薬物の代謝や排泄が早くなる。"
         Ko_Mon(3) = "<!- 4 On -->抗うつ薬を服用している場合には、口渇、排尿困難、嚥下障害などの副作用に注意する。"
         Ko_Mon(4) = "<!- 5 On -->高齢者は、薬剤により精神症状を生じやすい。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_033:
-        If mm <> 109034 Then GoTo L2009_034
+Lbl_109034:
+        If mm <> 109034 Then GoTo Lbl_109035
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->終末期について、より適切なものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->がんの場合には、個人差はあるものの、長い期間にわたり徐々に身体機能が低下していく。"
@@ -559,14 +558,14 @@ L2009_033:
         Ko_Mon(2) = "<!- 3 On -->老衰や認知症などの場合には、個人差はあるものの、長い期間を要して徐々に機能が低下していくため、最期を予測することが難しい。"
         Ko_Mon(3) = "<!- 4 On -->がんや慢性疾患の場合には、本人の状態を考慮し、在宅ケアにこだわることなく、医療機関への入院を選択肢として想定しておく必要がある。"
         Ko_Mon(4) = "<!- 5 On -->老衰や認知症などの場合には、廃用症候群の悪化を予防するために、リハビリテーション専門職の定期的な関わりや評価が必要である。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_034:
-        If mm <> 109035 Then GoTo L2009_035
+Lbl_109035:
+        If mm <> 109035 Then GoTo Lbl_109036
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->四肢麻痺のある要介護者に対する訪問介護の身体介護として介護保険で認められるものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->一般的な調理"
@@ -574,14 +573,14 @@ L2009_034:
         Ko_Mon(2) = "<!- 3 Off -->リハビリテーション"
         Ko_Mon(3) = "<!- 4 On -->通院介助"
         Ko_Mon(4) = "<!- 5 On -->足浴"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_035:
-        If mm <> 109036 Then GoTo L2009_036
+Lbl_109036:
+        If mm <> 109036 Then GoTo Lbl_109037
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護保険の訪問看護について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->真皮を超えた褥瘡の状態にある特別な管理を必要とする利用者に対して、計画的な管理を行った場合には、「特別管理加算」を算定することができる。"
@@ -589,14 +588,14 @@ L2009_035:
         Ko_Mon(2) = "<!- 3 On -->利用者やその家族等の同意を得て、利用者の身体的理由により、同時に複数の看護師が訪問看護を行った場合には、「複数名訪問看護加算」を算定することができる。"
         Ko_Mon(3) = "<!- 4 On -->利用者やその家族等の同意を得て、暴力行為のある利用者に、同時に複数の看護師等が訪問看護を行った場合には、「複数名訪問看護加算」を算定することができる。"
         Ko_Mon(4) = "<!- 5 Off -->利用者及びその家族等に説明し、同意を得て、死亡日前１ヶ月以内に２回以上ターミナルケアを実施した場合には、「ターミナルケア加算」を算定することができる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_036:
-        If mm <> 109037 Then GoTo L2009_037
+Lbl_109037:
+        If mm <> 109037 Then GoTo Lbl_109038
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->居宅療養管理指導について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->訪問看護師が療養上の相談及び支援を行った場合には、居宅療養管理指導費を算定することができる。"
@@ -604,14 +603,14 @@ L2009_036:
         Ko_Mon(2) = "<!- 3 Off -->居宅療養管理指導は、区分支給限度額の範囲内で適用されるサービスである。"
         Ko_Mon(3) = "<!- 4 On -->サービス担当者会議は、居宅療養管理指導を行う医師又は歯科医師の訪問先において開催することが可能である。"
         Ko_Mon(4) = "<!- 5 On -->居宅療養管理指導は、通院が困難な在宅の利用者に対して提供されるサービスである。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_037:
-        If mm <> 109038 Then GoTo L2009_038
+Lbl_109038:
+        If mm <> 109038 Then GoTo Lbl_109039
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->次の記述のうち適切なものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->廃用症候群には、精神的機能の低下は含まれない。"
@@ -619,14 +618,14 @@ L2009_037:
         Ko_Mon(2) = "<!- 3 On -->経管栄養を行っている高齢者では、便の形状や量が変化するため、その状態により経管栄養剤の変更を検討する。"
         Ko_Mon(3) = "<!- 4 Off -->口腔ケアにより、唾液の分泌や味覚の回復が促されるが、咳反射は低下する。"
         Ko_Mon(4) = "<!- 5 On -->高齢者の場合、低栄養状態や甲状腺疾患などで低体温になることがある。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_038:
-        If mm <> 109039 Then GoTo L2009_039
+Lbl_109039:
+        If mm <> 109039 Then GoTo Lbl_109040
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->次の記述のうち適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->ノロウイルスの消毒には、低濃度のエタノールを用いる。"
@@ -634,14 +633,14 @@ L2009_038:
         Ko_Mon(2) = "<!- 3 Off -->胃ろうによる経管栄養を行っている高齢者では、口腔ケアは必要ない。"
         Ko_Mon(3) = "<!- 4 Off -->帯状疱疹の原因は細菌感染であり、治療には抗菌薬が必要である。"
         Ko_Mon(4) = "<!- 5 On -->高齢者では唾液の分泌量が減り、う蝕や歯周病が起こりやすい。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_039:
-        If mm <> 109040 Then GoTo L2009_040
+Lbl_109040:
+        If mm <> 109040 Then GoTo Lbl_109041
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護保険施設の施設サービス費における栄養マネージメント加算について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->常勤の管理栄養士を１名以上配置しなければならない。"
@@ -649,14 +648,14 @@ L2009_039:
         Ko_Mon(2) = "<!- 3 On -->栄養スクリーニングを踏まえ、入所（院）者ごとの解決すべき課題を把握することを、「栄養アセスメント」という。"
         Ko_Mon(3) = "<!- 4 Off -->栄養アセスメントを踏まえ、医師の管理のもとに管理栄養士が栄養ケア計画を作成し、入所（院）者又は家族に説明し同意を得る。"
         Ko_Mon(4) = "<!- 5 Off -->低栄養状態に陥るリスクが低い者は、おおむね６カ月ごとに栄養状態のモニタリングを行う。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_040:
-        If mm <> 109041 Then GoTo L2009_041
+Lbl_109041:
+        If mm <> 109041 Then GoTo Lbl_109042
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->次の記述のうち適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->不感蒸泄(ふかんじょうせつ)とは、便や尿から水分が失われることである。"
@@ -664,14 +663,14 @@ L2009_040:
         Ko_Mon(2) = "<!- 3 Off -->高齢者では、体内の水分貯蔵量か多いため口渇が感じられにくい。"
         Ko_Mon(3) = "<!- 4 On -->熱中症では、循環器、筋肉、脳神経、腎臓に障害が起こりやすい。"
         Ko_Mon(4) = "<!- 5 Off -->浮腫を認める場合には、脱水はない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_041:
-        If mm <> 109042 Then GoTo L2009_042
+Lbl_109042:
+        If mm <> 109042 Then GoTo Lbl_109043
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->次の記述のうち適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->高齢者の有訴者率では、腰痛が最も多い。"
@@ -679,14 +678,14 @@ L2009_041:
         Ko_Mon(2) = "<!- 3 On -->全身性の廃用症候群には、心肺機能低下や起立性低血圧かある。"
         Ko_Mon(3) = "<!- 4 Off -->障害高齢者の日常生活自立度判定基準では、Jランクが最も重い。"
         Ko_Mon(4) = "<!- 5 Off -->変形性膝関節症は、歩行障害の原因とはならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_042:
-        If mm <> 109043 Then GoTo L2009_043
+Lbl_109043:
+        If mm <> 109043 Then GoTo Lbl_109044
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->認知機能に関して適切なものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->認知症の主症状は、認知機能障害及び判断能力の低下であり、これらは進行性である。"
@@ -694,14 +693,14 @@ L2009_042:
         Ko_Mon(2) = "<!- 3 On -->幻覚、妄想、徘徊、不潔行為などの認知症の周辺症状と呼ばれ、行動心理障害による症状である。"
         Ko_Mon(3) = "<!- 4 Off -->Mini-Mental State Examination(MMSE)の結果のみで、認知症と判断することができる。"
         Ko_Mon(4) = "<!- 5 Off -->自動車運転免許証の更新を受けようとする者で、更新期間満了日における年齢が６５歳以上の者は、認知機能に関する検査を受けなければならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_043:
-        If mm <> 109044 Then GoTo L2009_044
+Lbl_109044:
+        If mm <> 109044 Then GoTo Lbl_109045
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->次の記述のうち正しいものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->介護予防訪問リハビリテーションでは、モニタリングの結果、特に問題がない場合には、必ずしも介護予防サービス計画を作成した指定介護予防支援事業者に報告をしなくてもよい。"
@@ -709,14 +708,14 @@ L2009_043:
         Ko_Mon(2) = "<!- 3 Off -->病院、診療所、介護老人保健施設により提供される通所リハビリテーションは、医療保険と介護保険のどちらでも利用できる。"
         Ko_Mon(3) = "<!- 4 On -->介護療養型医療施設における理学療法については、介護保険から給付される。"
         Ko_Mon(4) = "<!- 5 Off -->訪問リハビリテーションは、病院、診療所、介護老人保健施設及び訪問看護ステーションから、理学療法士、作業療法士または言語聴覚士が訪問する。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_044:
-        If mm <> 109045 Then GoTo L2009_045
+Lbl_109045:
+        If mm <> 109045 Then GoTo Lbl_109046
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "保健医療サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->次の記述のうち適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->国際機能生活分類（ICF)とは、身体的な機能から評価したものである。"
@@ -724,14 +723,14 @@ L2009_044:
         Ko_Mon(2) = "<!- 3 On -->長期臥床状態では、尿路結石が形成されやすい。"
         Ko_Mon(3) = "<!- 4 Off -->経腸栄養法が選択された場合、基本的には経口から食事を摂取してはならない。"
         Ko_Mon(4) = "<!- 5 On -->糖尿病でインスリン治療中の高齢者では、低血糖が認知機能低下の要因となる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_045:
-        If mm <> 109046 Then GoTo L2009_046
+Lbl_109046:
+        If mm <> 109046 Then GoTo Lbl_109047
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->面接場面におけるコミュニケーションについて、より適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->時間配分、情報のまとめ方、相談関係の維持や確認などの面接場面の構造的な配置にかかわる内容は、コミュニケーション技術に含まれない。"
@@ -739,14 +738,14 @@ L2009_045:
         Ko_Mon(2) = "<!- 3 Off -->クローズドクエスチョンは、相談援助者の意図を含むことによってクライエントの答えを誘導してしまうので使用しない。"
         Ko_Mon(3) = "<!- 4 On -->「励まし、明確化、要約」といった技術を活用して、クライエントと相談援助者がともにクライエントの抱える課題を明確にしていく必要がある。"
         Ko_Mon(4) = "<!- 5 On -->クライエントが表明したり、しなかったりする情緒面の反応を確認し、その意味を考察し、クライエントに伝えることによって、面接の焦点が絞られてくる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_046:
-        If mm <> 109047 Then GoTo L2009_047
+Lbl_109047:
+        If mm <> 109047 Then GoTo Lbl_109048
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護支援専門員が行うソーシャルワークについて、より適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->介護保険は社会的によく知られるようになったので、ニーズ発見のためにこれ以上制度の周知に努める必要はない。"
@@ -754,14 +753,14 @@ L2009_046:
         Ko_Mon(2) = "<!- 3 Off -->要介護者に対するサービス利用を調整しているときに、別居している家族から利用を取消したいとの連絡があり、本人も同意しているとのことなので、サービスの利用の調整を止めた。"
         Ko_Mon(3) = "<!- 4 Off -->家族の間に秘密があるとトラブルが生じやすいので、要介護者から得られた情報はそのまま家族に伝える。"
         Ko_Mon(4) = "<!- 5 On -->家族の援助が必要な要介護者であるにもかかわらず、それをしない家族に対しても、家族関係の調整をしながら、あきらめずに継続的に働きかける。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_047:
-        If mm <> 109048 Then GoTo L2009_048
+Lbl_109048:
+        If mm <> 109048 Then GoTo Lbl_109049
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->集団援助技術（ソーシャルグループワーク）について、より適切なものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->集団援助技術とは、ワーカーが集団におけるメンバーの相互関係のダイナミックな動きを意図的に活用するものである。"
@@ -769,14 +768,14 @@ L2009_047:
         Ko_Mon(2) = "<!- 3 On -->ワーカーは、グループ全体としての活動を展開するだけではなく、メンバーの個別なニーズにも働きかける。"
         Ko_Mon(3) = "<!- 4 Off -->グループ内で対立が起きた場合には、メンバーの主体的な活動を重視し、ワーカーは介入すべきではない。"
         Ko_Mon(4) = "<!- 5 Off -->プログラムの円滑な実施を図るため、ワーカーは常にグループ内でリーダーとしての役割を担う。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_048:
-        If mm <> 109049 Then GoTo L2009_049
+Lbl_109049:
+        If mm <> 109049 Then GoTo Lbl_109050
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->援助困難事例への対処方法について、より適切なものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->初回訪問時にクライエントが支援を拒否した場合は、クライエントの意思を尊重し、その後の支援は中止する。"
@@ -784,14 +783,14 @@ L2009_048:
         Ko_Mon(2) = "<!- 3 On -->家族間の葛藤には複雑な背景があることもあり、多少の助言では改善されないことも多いが、それでも家族関係の調整的な援助を行っていく必要がある。"
         Ko_Mon(3) = "<!- 4 Off -->クライエントに認知症やサービスについての理解や知識が不足している場合でも、その状態を認めることが大切であり、知識や情報の提供は行わない。"
         Ko_Mon(4) = "<!- 5 On -->サービスに対するクライエントの理解を妨げないように、専門用語や外来語はなるべく使わないようにして情報の提供を行う。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_049:
-        If mm <> 109050 Then GoTo L2009_050
+Lbl_109050:
+        If mm <> 109050 Then GoTo Lbl_109051
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護保険の給付対象となる福祉用具について正しいものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->取付工事を伴わないスロープは、福祉用具貸与の対象となる。"
@@ -799,14 +798,14 @@ L2009_049:
         Ko_Mon(2) = "<!- 3 On -->入浴用いすなどの入浴補助用具は、特定福祉用具販売の対象となる。"
         Ko_Mon(3) = "<!- 4 Off -->車いすに付属するクッションなどの車いす付属品は、特定福祉用具販売の対象となる。"
         Ko_Mon(4) = "<!- 5 Off -->エアマットレスなどの床ずれ防止用具は、特定福祉用具販売の対象となる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_050:
-        If mm <> 109051 Then GoTo L2009_051
+Lbl_109051:
+        If mm <> 109051 Then GoTo Lbl_109052
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->訪問介護について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->居宅サービス計画がすでに作成されており、訪問介護の内容が明記されている場合は、訪問介護計画は作成しなくてもよい。"
@@ -814,14 +813,14 @@ L2009_050:
         Ko_Mon(2) = "<!- 3 On -->訪問介護事業者は、訪問介護サービスの提供中に事故が起きて利用者が怪我をした場合には、市町村、利用者の家族、担当の居宅介護支援事業者等に連絡し、必要な措置を講じなければならない。"
         Ko_Mon(3) = "<!- 4 Off -->サービス提供責任者は、事業所に所属する訪問介護員への技術指導を必ずしもおこなわなくてよい。"
         Ko_Mon(4) = "<!- 5 On -->訪問介護事業者は、サービス担当者会議において利用者の家族の個人情報を用いる場合は、その家族の同意を文書で得ておかなければならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_051:
-        If mm <> 109052 Then GoTo L2009_052
+Lbl_109052:
+        If mm <> 109052 Then GoTo Lbl_109053
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->訪問入浴介護について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->訪問入浴介護の提供には、看護職員１人と介護職員２人で行う場合のほか、介護職員３人で行う場合がある。"
@@ -829,14 +828,14 @@ L2009_051:
         Ko_Mon(2) = "<!- 3 Off -->利用者が胃ろうによる経管栄養を受けている場合には、訪問入浴介護は利用することができない。"
         Ko_Mon(3) = "<!- 4 On -->訪問入浴介護の従業者は、利用者の病状が急変した場合には、速やかに主治医に連絡する等の措置を講じなければならない。"
         Ko_Mon(4) = "<!- 5 On -->利用者が小規模多機能型居宅介護を利用しているときは、訪問入浴介護は保険給付の対象とはならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_052:
-        If mm <> 109053 Then GoTo L2009_053
+Lbl_109053:
+        If mm <> 109053 Then GoTo Lbl_109054
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->短期入所生活介護について正しいものはどれか。2つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->同居家族の休養をサービスの目的としており、一人暮らしの高齢者は原則利用できない。"
@@ -844,14 +843,14 @@ L2009_052:
         Ko_Mon(2) = "<!- 3 Off -->短期入所生活介護計画は、おおむね７日以上継続して利用が予定される利用者について作成しなければならない。"
         Ko_Mon(3) = "<!- 4 Off -->短期入所生活介護計画は、事業所に配置された介護支援専門員が作成を担当しなければならない。"
         Ko_Mon(4) = "<!- 5 On -->短期入所生活介護計画は、居宅サービス計画が作成されている場合には、その内容に沿って作成しなければならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_053:
-        If mm <> 109054 Then GoTo L2009_054
+Lbl_109054:
+        If mm <> 109054 Then GoTo Lbl_109055
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->認知症対応型共同生活介護について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->利用者の処遇上必要と認められる場合には、居室を２人部屋にすることができる。"
@@ -859,14 +858,14 @@ L2009_053:
         Ko_Mon(2) = "<!- 3 Off -->やむを得ず居宅で生活が継続できない理由がある場合には、認知症でない者も入居が可能である。"
         Ko_Mon(3) = "<!- 4 On -->共同生活住居ごとに、認知症対応型共同生活介護計画の作成を担当する計画作成担当者を置かなければならない。"
         Ko_Mon(4) = "<!- 5 Off -->認知症対応型共同生活介護計画は、居宅サービス計画に沿って作成されなければならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_054:
-        If mm <> 109055 Then GoTo L2009_055
+Lbl_109055:
+        If mm <> 109055 Then GoTo Lbl_109056
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->小規模多機能型居宅介護について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->小規模多機能型居宅介護の提供に当たっては、利用者、利用者の家族、地域住民、地域包括支援センター職員等によって構成される運営推進会議を設置することが望ましい。"
@@ -874,14 +873,14 @@ L2009_054:
         Ko_Mon(2) = "<!- 3 On -->小規模多機能型居宅介護計画を作成する介護支援専門員は、地域活動への参加の機会の提供等利用者の多様な活動の確保に努めなければならない。"
         Ko_Mon(3) = "<!- 4 Off -->登録定員は、２９人以下に設定しなければならない。"
         Ko_Mon(4) = "<!- 5 On -->通いサービスの利用者が登録定員に比べておおむね３分の１を下回る状態を続けてはならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_055:
-        If mm <> 109056 Then GoTo L2009_056
+Lbl_109056:
+        If mm <> 109056 Then GoTo Lbl_109057
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->介護老人福祉施設で施設サービス計画の作成を担当する介護支援専門員について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->入所者５０名ごとに１名を置かなくてはならない。"
@@ -889,14 +888,14 @@ L2009_055:
         Ko_Mon(2) = "<!- 3 Off -->従業者の業務の実施状況の把握を一元的に行わなくてはならない。"
         Ko_Mon(3) = "<!- 4 On -->入所者が居宅において日常生活を営むことができるかどうかについて、定期的に検討しなければならない。"
         Ko_Mon(4) = "<!- 5 On -->事故が発生したときにその状況や処置について記録しなければならない。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_056:
-        If mm <> 109057 Then GoTo L2009_057
+Lbl_109057:
+        If mm <> 109057 Then GoTo Lbl_109058
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->日常生活自立支援事業（（旧）地域福祉権利擁護事業）について正しいのはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->実施主体は、都道府県社会福祉協議会又は指定都市社会福祉協議会である。"
@@ -904,14 +903,14 @@ L2009_056:
         Ko_Mon(2) = "<!- 3 Off -->土地家屋の売買契約に関する援助が、事業内容に含まれる。"
         Ko_Mon(3) = "<!- 4 On -->福祉サービスの利用に関する苦情解決制度の利用援助が、事業内容に含まれる。"
         Ko_Mon(4) = "<!- 5 Off -->生活支援員は、支援計画の作成及び契約の締結に関する業務を行う。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_057:
-        If mm <> 109058 Then GoTo L2009_058
+Lbl_109058:
+        If mm <> 109058 Then GoTo Lbl_109059
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->成年後見制度における法定後見について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->後見開始等の審判は本人も請求することができる。"
@@ -919,14 +918,14 @@ L2009_057:
         Ko_Mon(2) = "<!- 3 Off -->後見開始等の審判を請求することができる親族は、二親等内に限られる。"
         Ko_Mon(3) = "<!- 4 On -->市町村長は、６５歳以上の者の福祉を図るため特に必要があると認めるときには、後見開始等の審判を請求することができる。"
         Ko_Mon(4) = "<!- 5 Off -->後見開始等の審判は、やむをえない事情がある場合は、市町村に請求することもできる。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_058:
-        If mm <> 109059 Then GoTo L2009_059
+Lbl_109059:
+        If mm <> 109059 Then GoTo Lbl_109060
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->生活保護における介護扶助について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 Off -->介護保険の被保険者である生活保護受給者が介護扶助を申請する場合には、要介護状態等の審査判定は福祉事務所自らが行う。"
@@ -934,14 +933,14 @@ L2009_058:
         Ko_Mon(2) = "<!- 3 On -->介護予防特定福祉用具販売と介護予防住宅改修は、介護扶助に含まれる。"
         Ko_Mon(3) = "<!- 4 Off -->住宅改修と特定福祉用具購入に関する介護扶助は、現物支給で行われる。"
         Ko_Mon(4) = "<!- 5 On -->介護扶助による居宅介護は、介護保険法の指定を受けた指定居宅サービス事業者のうち、生活保護法による指定を受けた事業者により提供される。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
-L2009_059:
-        If mm <> 109060 Then GoTo L2009_060
+Lbl_109060:
+        If mm <> 109060 Then GoTo Lbl_NotFound
         MM_Bun_Ya = ""
         MM_Bun_Ya &= "福祉サービス分野"
-        SS = MM_Bun_Ya
-        If com = 2 Then GoTo cho_2010_kaigo
+        Kekka = MM_Bun_Ya
+        If com = 2 Then GoTo Lbl_end
         Dai_mon = "<! 0 ->「高齢者虐待の防止、高齢者の養護者に対する支援等に関する法律」について正しいものはどれか。3つ選べ。"
 
         Ko_Mon(0) = "<!- 1 On -->介護支援専門員は、高齢者虐待を発見しやすい立場にあることを自覚し、高齢者虐待の早期発見に努めなければならない。"
@@ -949,78 +948,71 @@ L2009_059:
         Ko_Mon(2) = "<!- 3 Off -->この法律で対象とする養介護施設には、有料老人ホームは入らない。"
         Ko_Mon(3) = "<!- 4 On -->市町村は、養護者の負担軽減を図るため、高齢者が短期間養護を受けるための居室を確保するための措置を講じる。"
         Ko_Mon(4) = "<!- 5 On -->都道府県知事は、養介護施設従事者等による高齢者虐待の状況やそれに対する措置等について、毎年度公表する。"
-        GoTo L2009
+        GoTo Lbl_Kaitou
 
 ' Reached only when mm matched none of the 60 blocks. It falls into the shared code with Dai_mon
 ' and every Ko_Mon still Nothing, so the key is "" and the page shows an empty question with five
 ' empty list items.
-L2009_060:
-L2009:
-        Dim S_To_Kot, Str As String
+Lbl_NotFound:
+Lbl_Kaitou:
+        Dim Kotae, Naiyo As String
         '共通部分
-        S_To_Kot = ""
+        Kotae = ""
         ' The answer key comes from searching each statement for the text "On", which a correct
         ' statement carries in its "<!- n On -->" marker. The digit added is the array position
         ' plus one, not the number written in the marker. For 109001 (markers On, On, On, Off,
         ' Off) the key is "123"; for 109005 it is "135". Statement wording must never contain "On"
         ' itself, or that statement would be counted as correct. If no block matched, every Ko_Mon
         ' element is Nothing, InStr returns 0 for it, and the key is "".
-        n = InStr(1, Ko_Mon(0), "On")
-        If n > 0 Then S_To_Kot = S_To_Kot & "1"
-        n = InStr(1, Ko_Mon(1), "On")
-        If n > 0 Then S_To_Kot = S_To_Kot & "2"
-        n = InStr(1, Ko_Mon(2), "On")
-        If n > 0 Then S_To_Kot = S_To_Kot & "3"
-        n = InStr(1, Ko_Mon(3), "On")
-        If n > 0 Then S_To_Kot = S_To_Kot & "4"
-        n = InStr(1, Ko_Mon(4), "On")
-        If n > 0 Then S_To_Kot = S_To_Kot & "5"
+        If InStr(1, Ko_Mon(0), "On") > 0 Then Kotae = Kotae & "1"
+        If InStr(1, Ko_Mon(1), "On") > 0 Then Kotae = Kotae & "2"
+        If InStr(1, Ko_Mon(2), "On") > 0 Then Kotae = Kotae & "3"
+        If InStr(1, Ko_Mon(3), "On") > 0 Then Kotae = Kotae & "4"
+        If InStr(1, Ko_Mon(4), "On") > 0 Then Kotae = Kotae & "5"
 
-        SS = S_To_Kot
+        Kekka = Kotae
         ' The key is stored here for every com other than 2, and it is returned as is only when
         ' com = 3.
-        Siken_Kotae = S_To_Kot
+        Siken_Kotae = Kotae
 
         ' com = 3 asks only for the key. This jump leaves Siken_naiyo holding whatever an earlier
         ' call put there.
-        If com = 3 Then GoTo cho_2010_next_kaigo
+        If com = 3 Then GoTo Lbl_end
 
         '共通 
-        Str = ""
+        Naiyo = ""
         ' The page shows the question after a full-width space, then the statements as a numbered
         ' list, so list numbers 1 to 5 match the digits used in the key.
-        Str = Str & "<html><head><title></title></head><body>" & vbCrLf
+        Naiyo = Naiyo & "<html><head><title></title></head><body>" & vbCrLf
         ' The <font>, <B> and <p> opened here are closed in reverse order at the end of the page.
-        Str = Str & "<font face=" & Chr(34) & "ＭＳ ゴシック" & Chr(34) & " size=4><B>" & "<p class=MsoNormal>" & vbCrLf
+        Naiyo = Naiyo & "<font face=" & Chr(34) & "ＭＳ ゴシック" & Chr(34) & " size=4><B>" & "<p class=MsoNormal>" & vbCrLf
         ' CSS ignores the <!-- and --> inside the style element, so the 150% line height still
         ' applies to body.
-        Str = Str & "<style type=" & Chr(34) & "text/css" & Chr(34) & "> <!-- body {line-height : 150% ; } --> </style>" & vbCrLf
-        Str = Str & "　" & Dai_mon & vbCrLf
-        Str = Str & "<BR>" & vbCrLf
-        Str = Str & "<ol>" & vbCrLf
+        Naiyo = Naiyo & "<style type=" & Chr(34) & "text/css" & Chr(34) & "> <!-- body {line-height : 150% ; } --> </style>" & vbCrLf
+        Naiyo = Naiyo & "　" & Dai_mon & vbCrLf
+        Naiyo = Naiyo & "<BR>" & vbCrLf
+        Naiyo = Naiyo & "<ol>" & vbCrLf
         ' The <li> items are left unclosed, which HTML allows inside <ol>. The hidden marker of
         ' each statement follows the full-width space.
-        Str = Str & "<li>　" & Ko_Mon(0) & vbCrLf
-        Str = Str & "<li>　" & Ko_Mon(1) & vbCrLf
-        Str = Str & "<li>　" & Ko_Mon(2) & vbCrLf
-        Str = Str & "<li>　" & Ko_Mon(3) & vbCrLf
-        Str = Str & "<li>　" & Ko_Mon(4) & vbCrLf
-        Str = Str & "</ol>" & vbCrLf
-        Str = Str & "<BR>　" & vbCrLf
-        Str = Str & "</p></B></font></body></html>" & vbCrLf
+        Naiyo = Naiyo & "<li>　" & Ko_Mon(0) & vbCrLf
+        Naiyo = Naiyo & "<li>　" & Ko_Mon(1) & vbCrLf
+        Naiyo = Naiyo & "<li>　" & Ko_Mon(2) & vbCrLf
+        Naiyo = Naiyo & "<li>　" & Ko_Mon(3) & vbCrLf
+        Naiyo = Naiyo & "<li>　" & Ko_Mon(4) & vbCrLf
+        Naiyo = Naiyo & "</ol>" & vbCrLf
+        Naiyo = Naiyo & "<BR>　" & vbCrLf
+        Naiyo = Naiyo & "</p></B></font></body></html>" & vbCrLf
         ' This path runs for every com except 2 and 3. The page is returned and also kept in
         ' Siken_naiyo.
-        SS = Str
-        Siken_naiyo = Str
+        Kekka = Naiyo
+        Siken_naiyo = Naiyo
 
-' Both labels lead straight to the return. com = 3 arrives with the key in SS, and com = 2 arrives
-' with the subject label.
-cho_2010_next_kaigo:
-
-cho_2010_kaigo:
+' Every exit leads straight to the return. com = 3 arrives with the key in Kekka, and com = 2
+' arrives with the subject label.
+Lbl_end:
 
         ' The result is the label when com = 2, the key when com = 3, and the HTML page otherwise.
-        c_2009_kaigo_sien = SS
+        c_2009_kaigo_sien = Kekka
     End Function
 
 End Module
