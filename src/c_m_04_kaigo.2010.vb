@@ -18,9 +18,9 @@ Partial Module c_m_04_kaigo
         Dim mon(5) As String
 
             Dim kai(5) As String
-            Dim jj As String
+            Dim Kotae As String
             Dim ki(5) As String
-            Dim W_string As String
+            Dim oi As String
 
 
             Qname = "?"
@@ -36,7 +36,7 @@ Partial Module c_m_04_kaigo
 
 
             '出力先PATH
-            W_string = System.IO.Directory.GetCurrentDirectory
+            oi = System.IO.Directory.GetCurrentDirectory
             ' mm is 110000 plus the question number, so 110001 to 110060 cover questions 1 to 60.
             ' Subjects by number: 1 to 25 are 介護支援分野, 26 to 40 are 保健医療サービス分野, 41 to 45 are
             ' 保健医療サービス分野総合, and 46 to 60 are 福祉サービス分野.
@@ -741,47 +741,35 @@ Partial Module c_m_04_kaigo
                 c_2010_kaigo_sien = Qname
             Else
                 '答え出力
-                jj = ""
+                Kotae = ""
                 ' The answer key comes only from these markers, never from the $Kai value in the
                 ' header. A choice counts as correct when its text contains "On" anywhere. The
                 ' search is case-sensitive, so "Off" never matches. When a question is edited, the
                 ' On/Off markers and the $Kai digits must be changed together, or the stored
                 ' answer and the header will disagree.
-                i = InStr(mon(0), "On")
-
-                ' i is reused here as the InStr position. Only whether it is above zero matters,
-                ' meaning "On" was found somewhere in the choice.
-                If i > 0 Then
-                    jj = jj & "1"
+                If InStr(mon(0), "On") > 0 Then
+                    Kotae = Kotae & "1"
                 End If
-                i = InStr(mon(1), "On")
-
-                If i > 0 Then
-                    jj = jj & "2"
+                If InStr(mon(1), "On") > 0 Then
+                    Kotae = Kotae & "2"
                 End If
-                i = InStr(mon(2), "On")
-
-                If i > 0 Then
-                    jj = jj & "3"
+                If InStr(mon(2), "On") > 0 Then
+                    Kotae = Kotae & "3"
                 End If
-                i = InStr(mon(3), "On")
-
-                If i > 0 Then
-                    jj = jj & "4"
+                If InStr(mon(3), "On") > 0 Then
+                    Kotae = Kotae & "4"
                 End If
-                i = InStr(mon(4), "On")
-
-                If i > 0 Then
-                    jj = jj & "5"
+                If InStr(mon(4), "On") > 0 Then
+                    Kotae = Kotae & "5"
                 End If
                 ' Digits are appended in choice order, so the result is always ascending with no
                 ' separators. For example, question 1 marks choices 1 and 5 as On, which gives
                 ' "15", the same as its $Kai 15. If no choice is On, the result is an empty
                 ' string.
-                c_2010_kaigo_sien = jj
+                c_2010_kaigo_sien = Kotae
                 ' Siken_Kotae is set before the com = 3 exit, so it is current in every mode
                 ' except 2, including when the page is built.
-                Siken_Kotae = jj
+                Siken_Kotae = Kotae
                 ' With com = 3 the function returns the digits here. In every other mode the
                 ' return value set just above is replaced by the page, while Siken_Kotae keeps the
                 ' digits.
@@ -807,8 +795,7 @@ Partial Module c_m_04_kaigo
                 X_out = X_out & "<BR>" & vbCrLf
             Next i
             '出力
-            i = InStr(mon(0), "$oi")
-            If i = 0 Then
+            If InStr(mon(0), "$oi") = 0 Then
                 X_out = X_out & "<ol>" & vbCrLf
                 ' The loop runs to 5 but stops at the first empty choice. mon(5) is never
                 ' assigned, so at most five items are written. An empty choice in the middle would
@@ -840,7 +827,7 @@ Partial Module c_m_04_kaigo
             ' Each "$oi" anywhere in the page, not only in the first choice, becomes the
             ' working-directory path read at the start of the call. That path is the current
             ' directory of the process at call time, not the folder of the program.
-            X_out = Replace(X_out, "$oi", W_string)
+            X_out = Replace(X_out, "$oi", oi)
             ' @ stands for a double quote in the literals above, which keeps them free of doubled
             ' quotes. Every @ in the finished page is converted, including any in question or
             ' choice text. The directory path is inserted before this step, so any @ in the path
