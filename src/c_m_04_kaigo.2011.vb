@@ -60,8 +60,8 @@ Partial Module c_m_04_kaigo
             Mondai = "<! $r 0 ->高齢者を介護する家族の状況について正しいものはどれか。３つ選べ。"
 
             ' In every choice string, $On marks a correct choice and $Off an incorrect one. The
-            ' number after the marker is the choice number, which is the Sentakusi index plus one. The
-            ' marker begins with "<!" and has no "--", so an HTML parser treats it as a bogus
+            ' number after the marker is the choice number, which is the Sentakusi index plus one.
+            ' The marker begins with "<!" and has no "--", so an HTML parser treats it as a bogus
             ' comment ending at the first ">". As a result the marker is not shown on the page.
             Sentakusi(0) = "<! $No $Off 1 ->平成１９年国民生活基礎調査によれば、主な介護者は、同居の子の配偶者が最も多い。"
 
@@ -1120,8 +1120,8 @@ Partial Module c_m_04_kaigo
         ' The leading full-width space indents the question stem in the rendered page.
         Naiyo = Naiyo & "　" & Mondai & "<BR>" & vbCrLf
 
-        ' The ordered list numbers its items 1 to 5 in Sentakusi order, which matches the choice numbers
-        ' in the markers, so Sentakusi must stay in choice order.
+        ' The ordered list numbers its items 1 to 5 in Sentakusi order, which matches the choice
+        ' numbers in the markers, so Sentakusi must stay in choice order.
         Naiyo = Naiyo & "<ol>" & vbCrLf
 
         For xx = 0 To 4
