@@ -997,8 +997,8 @@ Lbl_Kaitou:
         ' on screen.
         wmon = wmon + "　" + Mondai + vbCrLf
         wmon = wmon + "<BR>" + vbCrLf
-        ' The ordered list numbers the choices 1 to 5 in Sentakusi order, which are the same numbers the
-        ' answer key digits use. Reordering these lines without reordering the key checks above
+        ' The ordered list numbers the choices 1 to 5 in Sentakusi order, which are the same numbers
+        ' the answer key digits use. Reordering these lines without reordering the key checks above
         ' would break the match between key and display.
         wmon = wmon + "<ol>" + vbCrLf
         wmon = wmon + "<li>　" + Sentakusi(0) + vbCrLf

@@ -28,8 +28,8 @@ Partial Module c_02_Sien_kaigo
         If mm >= 109026 And mm <= 109040 Then MM_Bun_Ya = "保健医療サービス分野"
         ' For 109041–109045 this sets the label ending in 総合, and that is the value Siken_Kubun
         ' and a com = 2 call get. The blocks for these numbers later write 保健医療サービス分野, but only
-        ' into MM_Bun_Ya and Kekka, after Siken_Kubun is already set. Kekka is then replaced by the key
-        ' or the HTML.
+        ' into MM_Bun_Ya and Kekka, after Siken_Kubun is already set. Kekka is then replaced by the
+        ' key or the HTML.
         If mm >= 109041 And mm <= 109045 Then MM_Bun_Ya = "保健医療サービス分野総合"
         If mm >= 109046 And mm <= 109060 Then MM_Bun_Ya = "福祉サービス分野"
         Kekka = MM_Bun_Ya

@@ -50,9 +50,9 @@ Partial Module c_m_04_kaigo
 
         ' Each question block sets three things. s_hantei is a marker line whose $Kot_ digits
         ' repeat the answer key. Mondai is the question stem. Sentakusi(0) to Sentakusi(4) are the
-        ' five choices. The $Kot_ digits are not derived from the choices, so changing an $On or $Off
-        ' marker means changing them too. Here choices 2, 4 and 5 are $On, and the marker reads
-        ' $Kot_245n.
+        ' five choices. The $Kot_ digits are not derived from the choices, so changing an $On or
+        ' $Off marker means changing them too. Here choices 2, 4 and 5 are $On, and the marker
+        ' reads $Kot_245n.
         If mm = 111001 Then
 
             s_hantei = "<! $Da2011 $mon_01 $Kot_245n ->"
